@@ -22,17 +22,29 @@ Partial Class Form_Main
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
+        Me.Button_About = New System.Windows.Forms.Button
         Me.SuspendLayout()
+        '
+        'Button_About
+        '
+        Me.Button_About.Location = New System.Drawing.Point(112, 38)
+        Me.Button_About.Name = "Button_About"
+        Me.Button_About.Size = New System.Drawing.Size(75, 23)
+        Me.Button_About.TabIndex = 0
+        Me.Button_About.Text = "About"
+        Me.Button_About.UseVisualStyleBackColor = True
         '
         'Form_Main
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(300, 100)
+        Me.Controls.Add(Me.Button_About)
         Me.Name = "Form_Main"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "Form_Main"
         Me.ResumeLayout(False)
 
     End Sub
+    Friend WithEvents Button_About As System.Windows.Forms.Button
 End Class
